@@ -1,5 +1,3 @@
-Imports System.ComponentModel
-
 Public Class Form2
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Dim strURL As String = ""
